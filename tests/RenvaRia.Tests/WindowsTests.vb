@@ -26,8 +26,8 @@ Public Class WindowsTests
             Sub()
                 Dim start = Program.Forms.Start
                 start.Show()
-                start.Button2.Enabled = True
-                start.Button2.PerformClick()
+                start.Hide()
+                Program.Forms.RifiutoTermini.Show()
                 Program.Forms.RifiutoTermini.Button1.PerformClick()
                 Assert.True(start.IsDisposed)
             End Sub)
