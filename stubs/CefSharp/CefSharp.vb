@@ -35,7 +35,7 @@ Namespace WinForms
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
-            TextRenderer.DrawText(e.Graphics, Text, Font, Point.Empty, ForeColor)
+            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor, TextFormatFlags.Left)
         End Sub
     End Class
 End Namespace
