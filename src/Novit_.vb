@@ -7,6 +7,8 @@ Public Class Novità
         Dim Settings As New CefSharp.WinForms.CefSettings()
         Settings.RemoteDebuggingPort = 8888
         Me.Browser = New CefSharp.WinForms.ChromiumWebBrowser() With {.Dock = DockStyle.Fill}
+        ' Never added to Controls, so the form's own Dispose would not release it.
+        AddHandler Me.Disposed, Sub() Me.Browser.Dispose()
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Closes only this window.

@@ -11,6 +11,8 @@ Public Class Updater
         browser = New CefSharp.WinForms.ChromiumWebBrowser() With {
             .Dock = DockStyle.Fill ' Occupa tutto lo spazio del form
         }
+        ' Never added to Controls, so the form's own Dispose would not release it.
+        AddHandler Me.Disposed, Sub() browser.Dispose()
 
         ' Add any initialization after the InitializeComponent() call.
 

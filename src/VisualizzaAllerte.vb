@@ -10,6 +10,8 @@ Public Class VisualizzaAllerte
         Dim settings As New CefSettings
         settings.RemoteDebuggingPort = 8888
         browser = New ChromiumWebBrowser With {.Dock = DockStyle.Fill}
+        ' Never added to Controls, so the form's own Dispose would not release it.
+        AddHandler Me.Disposed, Sub() browser.Dispose()
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 

@@ -20,6 +20,8 @@ Public Class Visualizzatore
 
         browser = New CefSharp.WinForms.ChromiumWebBrowser()
         browser.Dock = DockStyle.Fill
+        ' Never added to Controls, so the form's own Dispose would not release it.
+        AddHandler Me.Disposed, Sub() browser.Dispose()
 
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
