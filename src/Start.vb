@@ -48,7 +48,8 @@ Public Class Start
 
         Dim osInfo As OperatingSystem = Environment.OSVersion
 
-        If osInfo.Platform = PlatformID.Win32NT AndAlso osInfo.Version.Major = 10 AndAlso osInfo.Version.Minor = 1 Then
+        ' 6.1 is Windows 7. Without a manifest, Windows 8 and later all report 6.2 to this program.
+        If osInfo.Platform = PlatformID.Win32NT AndAlso osInfo.Version.Major = 6 AndAlso osInfo.Version.Minor = 1 Then
             MessageBox.Show("Attenzione: questo programma non è compatibile con la versione di Windows del tuo pc. ti consigliamo di aggiornare il tuo pc ad una versione superiore ", "Impossibile Eseuire il Programma, Versione Windows non Compatibile", MessageBoxButtons.OK, MessageBoxIcon.Error)
             MessageBox.Show("In alternativa puoi usare la versione Web del programma ", "Il Meteo a Prato Plus Edition", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Application.Exit()
