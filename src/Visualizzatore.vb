@@ -96,11 +96,7 @@ Public Class Visualizzatore
         ' This only shows Conferma_Chiusura. It does not close this window itself.
         Conferma_Chiusura.Show()
     End Sub
-    ''' <summary>
-    ''' The handler name does not matter. The Handles clause ties it to the Ordinanze_del_Comune
-    ''' item.
-    ''' </summary>
-    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles Ordinanze_del_Comune.Click
+    Private Sub Ordinanze_del_Comune_Click(sender As Object, e As EventArgs) Handles Ordinanze_del_Comune.Click
         VisualizzatorePagineWeb.Load("http://www.comune.prato.it/servizicomunali/ordinanze/trasporti/")
     End Sub
     Private Sub Vab_Di_Prato_Click(sender As Object, e As EventArgs) Handles Vab_Di_Prato.Click
